@@ -1,0 +1,271 @@
+Imports System.IO.Ports
+Imports System.Data.SqlClient
+Imports System.Data.Common
+Imports MySql.Data.MySqlClient
+
+Public Class Pesagem
+    Private VSemaforo As String
+    Private Comando As String
+    Private Peso As String
+    Private Peso1 As String
+    Private PesoReal As Decimal
+    Private com3 As SerialPort = Nothing
+    Private VData1 As String
+    Private Leitor As String
+
+    Private Val1, Val2, Val3 As String
+    Private Val4, Val5 As Integer
+    Delegate Sub SetTextCallback(ByVal [text] As String)
+
+    Private Sub Pesagem_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        'Abre a comunicação com a porta
+        Try
+            SerialPort1.PortName = ComBalanca
+            SerialPort1.BaudRate = Balde
+            SerialPort1.Open()
+        Catch ex As Exception
+            MsgBox("Configure corretamente a porta de comunicação", vbInformation)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs on a serial-port worker thread, not the UI thread. ReadExisting returns whatever bytes
+    ''' are buffered, which may be part of a reading or several. Any error is swallowed, so that
+    ''' chunk is lost.
+    ''' </summary>
+    Private Sub SerialPort1_DataReceived(sender As Object, e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
+        Try
+            ReceivedText(SerialPort1.ReadExisting())
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Retries by reopening the port, adding one to Val4 each time. On the call after the fifth
+    ''' retry it shows the message and resets the counter instead. A successful read never resets
+    ''' Val4.
+    ''' </summary>
+    Private Sub ResetPort1()
+        If Val4 = 5 Then
+            MsgBox("Ocorreu um erro na comunicação com a balança" & _
+                   "feche a tela de pesagem e abra denovo" & _
+                   "Caso o problema percista contacta o adminstrador do sistema.", vbCritical)
+            Val4 = 0
+        Else
+            SerialPort1.Close()
+            SerialPort1.Open()
+            Val4 = Val4 + 1
+        End If
+    End Sub
+
+    Private Sub ReceivedText(ByVal [text] As String)
+        Try
+            ' Controls may only be touched on the UI thread, so the call is re-posted through
+            ' Invoke and runs again there.
+            If Me.RichTextBox2.InvokeRequired Then
+                Dim x As New SetTextCallback(AddressOf ReceivedText)
+                Me.Invoke(x, New Object() {(text)})
+            Else
+                Me.RichTextBox2.Text &= [text]
+                Val1 = [text]
+                ' Chunks are appended to TextBox3 and mirrored into TextBox4, where Timer1 looks
+                ' for a complete reading.
+                Me.TextBox3.Text &= Val1
+                Me.TextBox4.Text = ""
+                Me.TextBox4.Text = Me.TextBox3.Text
+            End If
+        Catch ex As Exception
+            ResetPort1()
+        End Try
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        ' Val1 holds only the last chunk received, so parsing pauses only while that chunk is
+        ' exactly "Pesagem".
+        If Val1 = "Pesagem" Then Exit Sub
+        Try
+            ' Nothing is parsed until 18 characters have built up. The weight is the first 11 of
+            ' them, and anything after the 18th is discarded when the buffers are cleared.
+            If Me.TextBox4.TextLength >= 18 Then
+                Val2 = Me.TextBox4.Text.Substring(0, 18)
+                TextBox6.Text = Val2
+                Val2 = Me.TextBox6.Text.Substring(0, 11)
+                ' Multiplying by 1 turns the text into a number, so leading zeros drop:
+                ' "0001234.500" shows as 1234.5. Text that is not a number throws, and the Catch
+                ' below clears every buffer.
+                Me.TextPeso.Text = String.Format("{0:##0.000}", Val2) * 1
+                TextBox4.Text = ""
+                TextBox3.Text = ""
+                RichTextBox2.Text = ""
+            End If
+        Catch ex As Exception
+            TextBox3.Text = ""
+            TextBox4.Text = ""
+            TextBox6.Text = ""
+            TextBox5.Text = ""
+            RichTextBox2.Text = ""
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs every time the form regains focus, so the saved scale and light mode are read again
+    ''' each time.
+    ''' </summary>
+    Private Sub Pesagem_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        SeleBalnça()
+        SemaforoStatus()
+        ChekdSemafaro()
+    End Sub
+
+    Private Sub SeleBalnça()
+        If My.Settings.Balnça = "Bal1" Then
+            RadioButton1.Checked = True
+            LblSelecaoBalanca.Text = "BALANÇA 1"
+        Else
+            RadioButton1.Checked = False
+        End If
+        If My.Settings.Balnça = "Bal2" Then
+            RadioButton2.Checked = True
+            LblSelecaoBalanca.Text = "BALANÇA 2"
+        Else
+            RadioButton2.Checked = False
+        End If
+    End Sub
+
+    Private Sub RadioButton1_Click(sender As Object, e As EventArgs) Handles RadioButton1.Click
+        If RadioButton1.Checked = True Then
+            Dim balX As String
+            balX = "Bal1"
+            My.Settings.Balnça = balX
+            My.Settings.Save() 'Gravando o Arquivo
+            My.Settings.Reload() 'Carrenda o arquivo
+            MsgBox("Leitura de peso da balança 1")
+        End If
+        SeleBalnça()
+    End Sub
+
+    Private Sub RadioButton2_Click(sender As Object, e As EventArgs) Handles RadioButton2.Click
+        If RadioButton2.Checked = True Then
+            Dim bal2Y As String
+            bal2Y = "Bal2"
+            My.Settings.Balnça = bal2Y
+            My.Settings.Save() 'Gravando o Arquivo
+            My.Settings.Reload() 'Carrenda o arquivo
+            MsgBox("Leitura de peso da balança 2")
+        End If
+        SeleBalnça()
+    End Sub
+
+    Private Sub ChekdSemafaro()
+        If My.Settings.Semaforo = "Automatico" Then
+            RadioButton3.Checked = True
+        Else
+            RadioButton3.Checked = False
+        End If
+        If My.Settings.Semaforo = "Manual" Then
+            RadioButton4.Checked = True
+        Else
+            RadioButton4.Checked = False
+        End If
+    End Sub
+
+    Private Sub RadioButton3_Click(sender As Object, e As EventArgs) Handles RadioButton3.Click
+        If RadioButton3.Checked = True Then
+            VSemaforo = "Automatico"
+            My.Settings.Semaforo = VSemaforo
+            My.Settings.Save() 'Gravando o Arquivo
+            My.Settings.Reload() 'Carrenda o arquivo
+            MsgBox("Semáforo em automatico")
+            SemaforoStatus()
+        End If
+    End Sub
+
+    Private Sub RadioButton4_Click(sender As Object, e As EventArgs) Handles RadioButton4.Click
+        If RadioButton4.Checked = True Then
+            VSemaforo = "Manual"
+            My.Settings.Semaforo = VSemaforo
+            My.Settings.Save() 'Gravando o Arquivo
+            My.Settings.Reload() 'Carrenda o arquivo
+            MsgBox("Semáforo em Manual")
+            SemaforoStatus()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' An empty weight gives green, and over 300 gives red. A number from 0 to 300 leaves the light
+    ''' as it was. This runs only on activation and mode change, not after each reading.
+    ''' </summary>
+    Private Sub SemaforoStatus()
+        If TextPeso.Text = "" Then
+            SemaforoLiberado()
+        End If
+        If IsNumeric(TextPeso.Text) AndAlso CDbl(TextPeso.Text) > 300 Then
+            SemaforParado()
+        End If
+    End Sub
+
+    Private Sub SemaforoLiberado()
+        'Só liberdo
+        OvalLiberado.FillColor = Color.Green
+        OvalParado.FillColor = Color.Silver
+
+    End Sub
+    Private Sub SemaforParado()
+        'So Parado
+        OvalLiberado.FillColor = Color.Silver
+        OvalParado.FillColor = Color.Red
+    End Sub
+
+    Private Sub SemaforoDesligado()
+        OvalLiberado.FillColor = Color.Silver
+        OvalParado.FillColor = Color.Silver
+    End Sub
+
+    ''' <summary>
+    ''' VSemaforo is set only by the mode radio clicks, so until the operator clicks one, neither
+    ''' branch sees a mode.
+    ''' </summary>
+    Private Sub OvalLiberado_Click(sender As Object, e As EventArgs) Handles OvalLiberado.Click
+        If VSemaforo = "Manual" Then
+            SemaforoLiberado()
+        Else
+            MsgBox("Semaforo em Manual")
+        End If
+
+    End Sub
+
+    Private Sub OvalParado_Click(sender As Object, e As EventArgs) Handles OvalParado.Click
+        If VSemaforo = "Automatico" Then
+            SemaforParado()
+        Else
+            MsgBox("Semaforo em automatico")
+        End If
+    End Sub
+
+    Private Sub PCompleta_Click(sender As Object, e As EventArgs) Handles PCompleta.Click
+        PesagemEntradaSaida.MdiParent = MDIParent1
+        PesagemEntradaSaida.Show()
+    End Sub
+
+    Private Sub BtnImprimir_Click(sender As Object, e As EventArgs) Handles BtnImprimir.Click
+        FormPesquisaTicket.MdiParent = MDIParent1
+        FormPesquisaTicket.Show()
+    End Sub
+
+    Private Sub BtnSair_Click(sender As Object, e As EventArgs) Handles BtnSair.Click
+        SerialPort1.Close()
+        Try
+            Me.Close()
+            Me.Dispose()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub GroupBox6_Enter(sender As Object, e As EventArgs) Handles GroupBox6.Enter
+
+    End Sub
+
+    Private Sub ToolStrip1_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles ToolStrip1.ItemClicked
+
+    End Sub
+End Class
