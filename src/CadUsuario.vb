@@ -27,7 +27,7 @@ Public Class CadUsuario
 
     End Function
     Private Sub PExcluir()
-        Using Con As New MySql.Data.MySqlClient.MySqlConnection
+        Using Con As New MySql.Data.MySqlClient.MySqlConnection(db_con.ConnectionString)
             Try
                 Con.Open()
                 Dim query As String = "DELETE FROM cd_loguin WHERE Codigo=@Codigo"
@@ -42,7 +42,7 @@ Public Class CadUsuario
         End Using
     End Sub
     Private Sub PSalva()
-        Using Con As New MySql.Data.MySqlClient.MySqlConnection
+        Using Con As New MySql.Data.MySqlClient.MySqlConnection(db_con.ConnectionString)
             Try
                 Con.Open()
                 Dim query As String = "INSERT INTO cd_loguin (Usuario,Senha,Perfil) VALUES (?,?,?)"
@@ -62,7 +62,7 @@ Public Class CadUsuario
 
     Private Sub PEdita()
 
-        Using Con As New MySql.Data.MySqlClient.MySqlConnection
+        Using Con As New MySql.Data.MySqlClient.MySqlConnection(db_con.ConnectionString)
             Try
                 Con.Open()
                 Dim query As String = "UPDATE cd_loguin SET Usuario=?,Senha=?,Perfil=? WHERE Codigo=" & TextCodigo.Text
@@ -118,7 +118,7 @@ Public Class CadUsuario
     End Sub
     Private Sub PLerdados()
         Dim lerprodut As MySqlDataReader = Nothing
-        Using Con As New MySql.Data.MySqlClient.MySqlConnection
+        Using Con As New MySql.Data.MySqlClient.MySqlConnection(db_con.ConnectionString)
             Try
                 Con.Open()
                 Dim query As String = "SELECT * FROM cd_loguin WHERE Codigo=@Codigo"

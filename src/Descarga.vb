@@ -1,3 +1,5 @@
+Imports MySql.Data.MySqlClient
+
 Public Class Descarga
     Public teste As String
 
@@ -51,5 +53,86 @@ Public Class Descarga
         MsgBox("Você acabou de fechar a descarga desse produto!")
         txt_Ticket.Text = ""
         txt_Ticket.Select()
+    End Sub
+
+    ''' <summary>
+    ''' Lists the orders for the factory whose load waits to be unloaded.
+    ''' </summary>
+    Private Sub Lista_descarga()
+        Try
+            db_con.Open()
+            Dim comand As New MySqlCommand("SELECT Codigo, motorista, placa, produto, peso_bruto, n_nota, status FROM cd_inf_peso " &
+                "WHERE destino=@destino AND status=@status ORDER BY Codigo", db_con)
+            comand.Parameters.AddWithValue("@destino", "FÁBRICA")
+            comand.Parameters.AddWithValue("@status", "Aguardando")
+            Dim ordens As MySqlDataReader = comand.ExecuteReader()
+            DgvDescarga.Rows.Clear()
+            While ordens.Read()
+                DgvDescarga.Rows.Add(ordens("Codigo"), ordens("motorista"), ordens("placa"), ordens("produto"),
+                                     ordens("peso_bruto"), ordens("n_nota"), ordens("status"))
+            End While
+            ordens.Close()
+        Catch ex As Exception
+            Timer2.Stop()
+            MsgBox("Ocorreu um erro ao tentar carregar as ordens de descarga.:" & ex.Message, MsgBoxStyle.Information)
+        Finally
+            db_con.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The ticket number in txt_Ticket: as typed, or the 13 digits before the check digit when the
+    ''' release ticket's ITF-14 barcode was read.
+    ''' </summary>
+    Private Function CodigoOrdem() As String
+        If txt_Ticket.Text.Length = 14 Then Return txt_Ticket.Text.Substring(0, 13)
+        Return txt_Ticket.Text
+    End Function
+
+    ''' <summary>
+    ''' Shows the order of the ticket and keeps its unloading status in teste.
+    ''' </summary>
+    Private Sub pesquisa_ordem()
+        Try
+            db_con.Open()
+            Dim comand As New MySqlCommand("SELECT motorista, placa, produto, status FROM cd_inf_peso WHERE Codigo=@Codigo", db_con)
+            comand.Parameters.AddWithValue("@Codigo", CodigoOrdem())
+            Dim ordem As MySqlDataReader = comand.ExecuteReader()
+            If ordem.Read() Then
+                txt_Motorista.Text = ordem("motorista")
+                txt_Placa.Text = ordem("placa")
+                txt_Produto.Text = ordem("produto")
+                teste = ordem("status")
+            Else
+                limpar_ordem()
+                teste = ""
+            End If
+            ordem.Close()
+        Catch ex As Exception
+            MsgBox("Ocorreu um erro ao tentar pesquisar a ordem.:" & ex.Message, MsgBoxStyle.Information)
+        Finally
+            db_con.Close()
+        End Try
+    End Sub
+
+    Private Sub limpar_ordem()
+        txt_Ticket.Text = ""
+        txt_Motorista.Text = ""
+        txt_Placa.Text = ""
+        txt_Produto.Text = ""
+    End Sub
+
+    Private Sub update_descarga()
+        Try
+            db_con.Open()
+            Dim comand As New MySqlCommand("UPDATE cd_inf_peso SET status=@status WHERE Codigo=@Codigo", db_con)
+            comand.Parameters.AddWithValue("@status", "Descarregado")
+            comand.Parameters.AddWithValue("@Codigo", CodigoOrdem())
+            comand.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox("Ocorreu um erro ao tentar fechar a descarga.:" & ex.Message, MsgBoxStyle.Information)
+        Finally
+            db_con.Close()
+        End Try
     End Sub
 End Class

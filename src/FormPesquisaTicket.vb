@@ -1,3 +1,5 @@
+Imports MySql.Data.MySqlClient
+
 Public Class FormPesquisaTicket
 
 
@@ -49,5 +51,40 @@ Public Class FormPesquisaTicket
         TextPlacTicket.Enabled = False
         DateInicio.Enabled = True
         DateFinal.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Lists the tickets of the search mode chosen: "Por data" by plate and dates, "N° Ticket" by the
+    ''' ticket number, "Total Dia" by dates alone.
+    ''' </summary>
+    Private Sub PListaTicket()
+        Dim query As String = "SELECT Codigo, placa, produto, peso_liquido, data_entrada FROM cd_inf_peso WHERE "
+        If RadioButton1.Checked Then
+            query &= "placa=@placa AND data_entrada BETWEEN @inicio AND @final"
+        ElseIf RadioButton2.Checked Then
+            query &= "Codigo=@Codigo"
+        ElseIf RadioButton3.Checked Then
+            query &= "data_entrada BETWEEN @inicio AND @final"
+        Else
+            Exit Sub
+        End If
+        Try
+            db_con.Open()
+            Dim comand As New MySqlCommand(query & " ORDER BY Codigo", db_con)
+            comand.Parameters.AddWithValue("@placa", TextPlacTicket.Text)
+            comand.Parameters.AddWithValue("@Codigo", TextPlacTicket.Text)
+            comand.Parameters.AddWithValue("@inicio", DateInicio.Value.Date)
+            comand.Parameters.AddWithValue("@final", DateFinal.Value.Date)
+            Dim tickets As MySqlDataReader = comand.ExecuteReader()
+            DgvTicket.Rows.Clear()
+            While tickets.Read()
+                DgvTicket.Rows.Add(tickets("Codigo"), tickets("placa"), tickets("produto"), tickets("peso_liquido"), tickets("data_entrada"))
+            End While
+            tickets.Close()
+        Catch ex As Exception
+            MsgBox("Ocorreu um erro ao tentar pesquisar os tickets.:" & ex.Message, MsgBoxStyle.Information)
+        Finally
+            db_con.Close()
+        End Try
     End Sub
 End Class

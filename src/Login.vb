@@ -28,6 +28,36 @@ Public Class Login
     End If
   End Function
 
+  ''' <summary>
+  ''' Looks the login and password up in cd_loguin. On a match the user's data and the menu of the
+  ''' role go to the main window, which takes Login's place; otherwise Login stays.
+  ''' </summary>
+  Sub PLogarSitema()
+    Dim usuario As New DataTable
+    Try
+      Dim comand As New MySqlCommand("SELECT * FROM cd_loguin WHERE Usuario=@Usuario AND Senha=@Senha", db_con)
+      comand.Parameters.AddWithValue("@Usuario", Me.TextLoguin.Text)
+      comand.Parameters.AddWithValue("@Senha", Me.TextSenha.Text)
+      Dim adaptador As New MySqlDataAdapter(comand)
+      adaptador.Fill(usuario)
+    Catch ex As Exception
+      MsgBox("Não foi possivel conectar-se ao banco de dados, por favor entre em contato com o suporte!")
+      Exit Sub
+    End Try
+    If usuario.Rows.Count = 0 Then
+      MsgBox("Usuário ou senha incorretos!", MsgBoxStyle.Exclamation)
+      Exit Sub
+    End If
+    cargoUsuario = usuario.Rows(0)("Perfil")
+    nomeUsuario = usuario.Rows(0)("Nome")
+    sobrenomeUsuario = usuario.Rows(0)("Sobrenome")
+    ConfiguracaoCargo()
+    TextoAjuda()
+    ChamarInfor()
+    MDIParent1.Show()
+    Me.Hide()
+  End Sub
+
   Private Sub BtnOk_Click(sender As Object, e As EventArgs) Handles BtnOk.Click
     cnn_mysql()
     Loguin()

@@ -20,7 +20,7 @@ Module Mdl_comandos_simples
             ' net is also 0, rather than an error.
             Diferensareal = CDbl(Liquido) / CDbl(PesagemEntradaSaida.TextPesoNotafiscal.Text) * 100
             Diferensareal = Math.Abs(Diferensareal)
-            PesagemEntradaSaida.TextDiferença.Text = String.Format("{0: #0,00}", Math.Abs(Diferensareal))
+            PesagemEntradaSaida.TextDiferença.Text = String.Format("{0: #0.00}", Math.Abs(Diferensareal))
             ' These run only after the net and difference boxes hold their new values, so anything
             ' they read from the form sees the updated figures.
             Call PEditaPesagem()
@@ -32,11 +32,146 @@ Module Mdl_comandos_simples
             Liquido = CDbl(CStr(PesagemEntradaSaida.TextPesoLiquido.Text)) - CDbl(CStr(PesagemEntradaSaida.TextPesoNotafiscal.Text))
             Diferensareal = CDbl(Liquido) / CDbl(PesagemEntradaSaida.TextPesoNotafiscal.Text) * 100
             Diferensareal = Math.Abs(Diferensareal)
-            PesagemEntradaSaida.TextDiferença.Text = String.Format("{0: #0,00}", Math.Abs(Diferensareal))
+            PesagemEntradaSaida.TextDiferença.Text = String.Format("{0: #0.00}", Math.Abs(Diferensareal))
             Call PEditaPesagem()
             Call PListaPesagenAberta()
             Call PcCarregaPesagem()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Saves the first weighing as a new open cd_inf_peso row and shows its ticket number.
+    ''' </summary>
+    Public Sub PSalvaPesagem()
+        Try
+            db_con.Open()
+            Dim query As String = "INSERT INTO cd_inf_peso (data_entrada, placa, placa_cavalo, motorista, produto, " &
+                "fornecedor_cliente, corretora, lote, transportador, n_nota, peso_nota, destino, cond_veiculo, balanca, " &
+                "peso_bruto, peso_liquido_corrigido, obs, usuario) VALUES (@data_entrada, @placa, @placa_cavalo, @motorista, " &
+                "@produto, @fornecedor_cliente, @corretora, @lote, @transportador, @n_nota, @peso_nota, @destino, " &
+                "@cond_veiculo, @balanca, @peso_bruto, @peso_liquido_corrigido, @obs, @usuario)"
+            Dim comand As New MySqlCommand(query, db_con)
+            With PesagemEntradaSaida
+                comand.Parameters.AddWithValue("@data_entrada", .DateTimePicker1.Value.Date)
+                comand.Parameters.AddWithValue("@placa", .TextPlaca.Text)
+                comand.Parameters.AddWithValue("@placa_cavalo", .TextPlacaCavalo.Text)
+                comand.Parameters.AddWithValue("@motorista", .TextMotorista.Text)
+                comand.Parameters.AddWithValue("@produto", .CbxProdMaterial.Text)
+                comand.Parameters.AddWithValue("@fornecedor_cliente", .CbxFornCliente.Text)
+                comand.Parameters.AddWithValue("@corretora", .CbxCorretora.Text)
+                comand.Parameters.AddWithValue("@lote", .CbxLote.Text)
+                comand.Parameters.AddWithValue("@transportador", .CbxTransportador.Text)
+                comand.Parameters.AddWithValue("@n_nota", .TextNotafiscal.Text)
+                comand.Parameters.AddWithValue("@peso_nota", CDbl(.TextPesoNotafiscal.Text))
+                comand.Parameters.AddWithValue("@destino", .TxtDestino.Text)
+                comand.Parameters.AddWithValue("@cond_veiculo", CondVeiculo)
+                comand.Parameters.AddWithValue("@balanca", Balanca)
+                comand.Parameters.AddWithValue("@peso_bruto", CDbl(.TextPesoBruto.Text))
+                comand.Parameters.AddWithValue("@peso_liquido_corrigido", CDbl(.TextPesoLiquidoCorrigido.Text))
+                comand.Parameters.AddWithValue("@obs", .TextObs.Text)
+                comand.Parameters.AddWithValue("@usuario", nomeUsuario)
+                comand.ExecuteNonQuery()
+                .TextTicket.Text = comand.LastInsertedId
+            End With
+        Catch ex As Exception
+            MsgBox("Ocorreu um erro ao tentar gravar a pesagem.:" & ex.Message, MsgBoxStyle.Information)
+        Finally
+            db_con.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Saves the second weighing of the loaded ticket (its weight, the net weight and the difference
+    ''' as shown) with the fields that stay editable, and closes the weighing.
+    ''' </summary>
+    Public Sub PEditaPesagem()
+        Try
+            db_con.Open()
+            Dim query As String = "UPDATE cd_inf_peso SET data_saida=@data_saida, placa=@placa, placa_cavalo=@placa_cavalo, " &
+                "n_nota=@n_nota, obs=@obs, tara=@tara, peso_liquido=@peso_liquido, diferenca=@diferenca, situacao=@situacao " &
+                "WHERE Codigo=@Codigo"
+            Dim comand As New MySqlCommand(query, db_con)
+            With PesagemEntradaSaida
+                comand.Parameters.AddWithValue("@data_saida", .DateTimePicker2.Value.Date)
+                comand.Parameters.AddWithValue("@placa", .TextPlaca.Text)
+                comand.Parameters.AddWithValue("@placa_cavalo", .TextPlacaCavalo.Text)
+                comand.Parameters.AddWithValue("@n_nota", .TextNotafiscal.Text)
+                comand.Parameters.AddWithValue("@obs", .TextObs.Text)
+                comand.Parameters.AddWithValue("@tara", CDbl(.TextPesoReal.Text))
+                comand.Parameters.AddWithValue("@peso_liquido", CDbl(.TextPesoLiquido.Text))
+                comand.Parameters.AddWithValue("@diferenca", CDbl(.TextDiferença.Text))
+                comand.Parameters.AddWithValue("@situacao", "Fechado")
+                comand.Parameters.AddWithValue("@Codigo", .TextTicket.Text)
+            End With
+            comand.ExecuteNonQuery()
+        Catch ex As Exception
+            MsgBox("Ocorreu um erro ao tentar gravar a 2º pesagem.:" & ex.Message, MsgBoxStyle.Information)
+        Finally
+            db_con.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Lists the weighings still waiting for their second weighing.
+    ''' </summary>
+    Public Sub PListaPesagenAberta()
+        Try
+            Dim comand As New MySqlCommand("SELECT Codigo, placa, motorista, produto, peso_bruto, data_entrada " &
+                "FROM cd_inf_peso WHERE situacao=@situacao ORDER BY Codigo", db_con)
+            comand.Parameters.AddWithValue("@situacao", "Aberto")
+            Dim tabela As New DataTable
+            Dim adaptador As New MySqlDataAdapter(comand)
+            adaptador.Fill(tabela)
+            PesagemEntradaSaida.DgvPesagens.DataSource = tabela
+        Catch ex As Exception
+            MsgBox("Ocorreu um erro ao tentar carregar as pesagens em aberto.:" & ex.Message, MsgBoxStyle.Information)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Loads the weighing whose number is in TextTicket for its second weighing, and locks the fields
+    ''' that the user's role may not change.
+    ''' </summary>
+    Public Sub PcCarregaPesagem()
+        Try
+            Dim comand As New MySqlCommand("SELECT * FROM cd_inf_peso WHERE Codigo=@Codigo", db_con)
+            comand.Parameters.AddWithValue("@Codigo", PesagemEntradaSaida.TextTicket.Text)
+            Dim tabela As New DataTable
+            Dim adaptador As New MySqlDataAdapter(comand)
+            If adaptador.Fill(tabela) = 0 Then Exit Sub
+            Dim pesagem As DataRow = tabela.Rows(0)
+            With PesagemEntradaSaida
+                .LblMsg1.Text = "2º pesagem"
+                .DateTimePicker1.Value = pesagem("data_entrada")
+                If Not IsDBNull(pesagem("data_saida")) Then .DateTimePicker2.Value = pesagem("data_saida")
+                .TextPlaca.Text = pesagem("placa")
+                .TextPlacaCavalo.Text = pesagem("placa_cavalo")
+                .TextMotorista.Text = pesagem("motorista")
+                .CbxProdMaterial.Text = pesagem("produto")
+                .CbxFornCliente.Text = pesagem("fornecedor_cliente")
+                .CbxCorretora.Text = pesagem("corretora")
+                .CbxLote.Text = pesagem("lote")
+                .CbxTransportador.Text = pesagem("transportador")
+                .TextNotafiscal.Text = pesagem("n_nota")
+                .TextPesoNotafiscal.Text = pesagem("peso_nota")
+                .TxtDestino.Text = pesagem("destino")
+                .RadioCheio.Checked = pesagem("cond_veiculo") = "Carregado"
+                .RadioVazil.Checked = pesagem("cond_veiculo") = "Vazio"
+                .RadioBalanca1.Checked = pesagem("balanca") = "Balança 1"
+                .RadioBalanca2.Checked = pesagem("balanca") = "Balança 2"
+                .TextPesoBruto.Text = pesagem("peso_bruto")
+                .TextTara.Text = pesagem("tara")
+                .TextPesoLiquido.Text = String.Format("{0: ##0,000}", pesagem("peso_liquido"))
+                .TextPesoLiquidoCorrigido.Text = pesagem("peso_liquido_corrigido")
+                .TextDiferença.Text = String.Format("{0: #0.00}", pesagem("diferenca"))
+                .TextObs.Text = pesagem("obs").ToString
+                .Lbl_situação.Text = pesagem("situacao")
+                .Lbl_situação.Visible = True
+            End With
+            desabilitacampos()
+        Catch ex As Exception
+            MsgBox("Ocorreu um erro ao tentar carregar a pesagem.:" & ex.Message, MsgBoxStyle.Information)
+        End Try
     End Sub
 
     Public Sub desabilitacampos()
@@ -297,5 +432,168 @@ Module Mdl_comandos_simples
                 Cad_Motorista.TxtCNH.Text = ""
             End If
         End If
+    End Sub
+
+    ' The driver loaded by the last search, with its values as saved; Nothing when none is loaded.
+    Private MotoristaAtual As DataRow
+
+    ''' <summary>
+    ''' Fills the name list of Cad_Motorista with every driver.
+    ''' </summary>
+    Public Sub carrega_moto2()
+        Try
+            Cad_Motorista.TxtNome.Items.Clear()
+            For Each motorista As movedbDataSet.cd_motoristaRow In New movedbDataSetTableAdapters.cd_motoristaTableAdapter().GetData().Rows
+                Cad_Motorista.TxtNome.Items.Add(motorista.nome_motorista)
+            Next
+        Catch ex As Exception
+            MsgBox("Ocorreu um erro ao tentar carregar os motoristas.:" & ex.Message, MsgBoxStyle.Information)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Fills the name list again and keeps the name typed.
+    ''' </summary>
+    Public Sub carrega_moto()
+        Dim nome As String = Cad_Motorista.TxtNome.Text
+        carrega_moto2()
+        Cad_Motorista.TxtNome.Text = nome
+    End Sub
+
+    Public Sub pesquisar_mot_nome()
+        PesquisaMotorista("nome_motorista", Cad_Motorista.TxtNome.Text)
+    End Sub
+
+    Public Sub pesquisar_mot_cpf()
+        PesquisaMotorista("cpf", Cad_Motorista.TxtCPF.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Fills Cad_Motorista with the driver whose column holds the value; nothing changes when no
+    ''' driver does.
+    ''' </summary>
+    Private Sub PesquisaMotorista(coluna As String, valor As String)
+        Try
+            Dim comand As New MySqlCommand("SELECT * FROM cd_motorista WHERE " & coluna & "=@valor", db_con)
+            comand.Parameters.AddWithValue("@valor", valor)
+            Dim tabela As New DataTable
+            Dim adaptador As New MySqlDataAdapter(comand)
+            If adaptador.Fill(tabela) = 0 Then Exit Sub
+            MotoristaAtual = tabela.Rows(0)
+            With Cad_Motorista
+                .TxtNome.Text = MotoristaAtual("nome_motorista")
+                .TxtTelefone.Text = MotoristaAtual("telefone")
+                .TxtCPF.Text = MotoristaAtual("cpf")
+                .TxtCNH.Text = MotoristaAtual("cnh")
+                .cmResticao.Text = MotoristaAtual("restricao")
+                .quant_adv.Value = MotoristaAtual("advertencias")
+                .obs_moto.Text = MotoristaAtual("obs").ToString
+                .TxtANTT.Text = MotoristaAtual("antt")
+                .TxtValCnh.Text = MotoristaAtual("validade_cnh")
+                .TxtValAntt.Text = MotoristaAtual("validade_antt")
+            End With
+        Catch ex As Exception
+            MsgBox("Ocorreu um erro ao tentar pesquisar o motorista.:" & ex.Message, MsgBoxStyle.Information)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' doc_valid gets the number of drivers that already have the CPF or the CNH of the form.
+    ''' </summary>
+    Public Sub verifica_doc()
+        Try
+            db_con.Open()
+            Dim comand As New MySqlCommand("SELECT COUNT(*) FROM cd_motorista WHERE cpf=@cpf OR cnh=@cnh", db_con)
+            comand.Parameters.AddWithValue("@cpf", Cad_Motorista.TxtCPF.Text)
+            comand.Parameters.AddWithValue("@cnh", Cad_Motorista.TxtCNH.Text)
+            doc_valid = CInt(comand.ExecuteScalar())
+        Catch ex As Exception
+            MsgBox("Ocorreu um erro ao tentar verificar os documentos.:" & ex.Message, MsgBoxStyle.Information)
+        Finally
+            db_con.Close()
+        End Try
+    End Sub
+
+    Public Sub S_Motorista()
+        Try
+            With Cad_Motorista
+                Dim adaptador As New movedbDataSetTableAdapters.cd_motoristaTableAdapter
+                adaptador.Insert(.TxtNome.Text, .TxtCPF.Text, .TxtTelefone.Text, .TxtCNH.Text, Nothing)
+                PGravaDadosMotorista("cpf", .TxtCPF.Text)
+            End With
+            MsgBox("Motorista cadastrado com sucesso!", MsgBoxStyle.Information)
+        Catch ex As Exception
+            MsgBox("Ocorreu um erro ao tentar cadastrar o motorista.:" & ex.Message, MsgBoxStyle.Information)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Saves the changes of the driver loaded by the last search.
+    ''' </summary>
+    Public Sub EditarMotorista()
+        Try
+            With Cad_Motorista
+                Dim adaptador As New movedbDataSetTableAdapters.cd_motoristaTableAdapter
+                adaptador.Update(.TxtNome.Text, .TxtCPF.Text, .TxtTelefone.Text, .TxtCNH.Text, Nothing, MotoristaAtual("id"),
+                                 MotoristaAtual("cpf"), MotoristaAtual("telefone"), MotoristaAtual("cnh"))
+                PGravaDadosMotorista("id", MotoristaAtual("id"))
+            End With
+            MsgBox("Motorista alterado com sucesso!", MsgBoxStyle.Information)
+            carrega_moto()
+        Catch ex As Exception
+            MsgBox("Ocorreu um erro ao tentar alterar o motorista.:" & ex.Message, MsgBoxStyle.Information)
+        End Try
+    End Sub
+
+    Public Sub Del_Motorista()
+        Try
+            Dim adaptador As New movedbDataSetTableAdapters.cd_motoristaTableAdapter
+            adaptador.Delete(MotoristaAtual("id"), MotoristaAtual("cpf"), MotoristaAtual("telefone"), MotoristaAtual("cnh"))
+            MsgBox("Motorista excluído com sucesso!", MsgBoxStyle.Information)
+            limpar_mot()
+            carrega_moto2()
+        Catch ex As Exception
+            MsgBox("Ocorreu um erro ao tentar excluir o motorista.:" & ex.Message, MsgBoxStyle.Information)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Saves the fields that cd_motoristaTableAdapter does not hold, for the driver whose column
+    ''' holds the value.
+    ''' </summary>
+    Private Sub PGravaDadosMotorista(coluna As String, valor As Object)
+        Try
+            db_con.Open()
+            Dim comand As New MySqlCommand("UPDATE cd_motorista SET restricao=@restricao, advertencias=@advertencias, obs=@obs, " &
+                "antt=@antt, validade_cnh=@validade_cnh, validade_antt=@validade_antt WHERE " & coluna & "=@valor", db_con)
+            With Cad_Motorista
+                comand.Parameters.AddWithValue("@restricao", .cmResticao.Text)
+                comand.Parameters.AddWithValue("@advertencias", .quant_adv.Value)
+                comand.Parameters.AddWithValue("@obs", .obs_moto.Text)
+                comand.Parameters.AddWithValue("@antt", .TxtANTT.Text)
+                comand.Parameters.AddWithValue("@validade_cnh", .TxtValCnh.Text)
+                comand.Parameters.AddWithValue("@validade_antt", .TxtValAntt.Text)
+            End With
+            comand.Parameters.AddWithValue("@valor", valor)
+            comand.ExecuteNonQuery()
+        Finally
+            db_con.Close()
+        End Try
+    End Sub
+
+    Public Sub limpar_mot()
+        MotoristaAtual = Nothing
+        With Cad_Motorista
+            .TxtNome.Text = ""
+            .TxtTelefone.Text = ""
+            .TxtCPF.Text = ""
+            .TxtCNH.Text = ""
+            .cmResticao.Text = ""
+            .quant_adv.Value = 0
+            .obs_moto.Text = ""
+            .TxtANTT.Text = ""
+            .TxtValCnh.Text = ""
+            .TxtValAntt.Text = ""
+        End With
     End Sub
 End Module
