@@ -12,7 +12,7 @@ Module Mdl
             If db_con IsNot Nothing Then
                 db_con.Close()
             End If
-            db_con.ConnectionString = String.Format("server={0}; user id={1}; password={2}; database={3}; pooling=false", dbhost, _
+            db_con.ConnectionString = String.Format("server={0}; user id={1}; password={2}; database={3}; pooling=false; persist security info=true", dbhost, _
                                                     user, pass, dbname)
             Try
                 db_con.Open()

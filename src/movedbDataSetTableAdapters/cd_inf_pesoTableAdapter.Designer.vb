@@ -80,14 +80,11 @@ Namespace movedbDataSetTableAdapters
             tableMapping.DataSetTable = "cd_inf_peso"
             tableMapping.ColumnMappings.Add("Codigo", "Codigo")
             tableMapping.ColumnMappings.Add("data_entrada", "data_entrada")
-            tableMapping.ColumnMappings.Add("data_saida", "data_saida")
             tableMapping.ColumnMappings.Add("placa", "placa")
             tableMapping.ColumnMappings.Add("motorista", "motorista")
             tableMapping.ColumnMappings.Add("produto", "produto")
             tableMapping.ColumnMappings.Add("fornecedor_cliente", "fornecedor_cliente")
-            tableMapping.ColumnMappings.Add("transportador", "transportador")
             tableMapping.ColumnMappings.Add("n_nota", "n_nota")
-            tableMapping.ColumnMappings.Add("peso_nota", "peso_nota")
             tableMapping.ColumnMappings.Add("destino", "destino")
             tableMapping.ColumnMappings.Add("peso_bruto", "peso_bruto")
             tableMapping.ColumnMappings.Add("tara", "tara")
@@ -109,10 +106,9 @@ Namespace movedbDataSetTableAdapters
             Me._commandCollection = New Global.MySql.Data.MySqlClient.MySqlCommand(1) {}
             Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT `Codigo`, `data_entrada`, `data_saida`, `placa`, `motorista`, `produto`, "& _ 
-                "`fornecedor_cliente`, `transportador`, `n_nota`, `peso_nota`, `destino`, `peso_b"& _ 
-                "ruto`, `tara`, `peso_liquido`, `diferenca` FROM `cd_inf_peso` WHERE (`Codigo` = "& _ 
-                "@Codigo)"
+            Me._commandCollection(0).CommandText = "SELECT `Codigo`, `data_entrada`, `placa`, `motorista`, `produto`, `fornecedor_cl"& _ 
+                "iente`, `n_nota`, `destino`, `peso_bruto`, `tara`, `peso_liquido`, `diferenca` F"& _ 
+                "ROM `cd_inf_peso` WHERE (`Codigo` = @Codigo)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.MySql.Data.MySqlClient.MySqlParameter
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
@@ -124,11 +120,11 @@ Namespace movedbDataSetTableAdapters
             Me._commandCollection(0).Parameters.Add(param)
             Me._commandCollection(1) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT `Codigo`, `data_entrada`, `data_saida`, `placa`, `motorista`, `produto`, "& _ 
-                "`fornecedor_cliente`, `transportador`, `n_nota`, `peso_nota`, `destino`, `peso_b"& _ 
-                "ruto`, `tara`, `peso_liquido`, `diferenca` FROM `cd_inf_peso` WHERE (`data_entra"& _ 
-                "da` BETWEEN STR_TO_DATE(@DataInicio, '%d/%m/%Y') AND STR_TO_DATE(@DataFinal, '%d"& _ 
-                "/%m/%Y')) AND (`destino` = @Tipo) ORDER BY `Codigo`"
+            Me._commandCollection(1).CommandText = "SELECT `Codigo`, `data_entrada`, `placa`, `motorista`, `produto`, `fornecedor_cl"& _ 
+                "iente`, `n_nota`, `destino`, `peso_bruto`, `tara`, `peso_liquido`, `diferenca` F"& _ 
+                "ROM `cd_inf_peso` WHERE (`data_entrada` BETWEEN STR_TO_DATE(@DataInicio, '%d/%m/"& _ 
+                "%Y') AND STR_TO_DATE(@DataFinal, '%d/%m/%Y')) AND (`destino` = @Tipo) ORDER BY `"& _ 
+                "Codigo`"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "@DataInicio"
