@@ -157,8 +157,8 @@ Module Mdl_comandos_simples
                 .TxtDestino.Text = pesagem("destino")
                 .RadioCheio.Checked = pesagem("cond_veiculo") = "Carregado"
                 .RadioVazil.Checked = pesagem("cond_veiculo") = "Vazio"
-                .RadioBalanca1.Checked = pesagem("balanca") = "Balança 1"
-                .RadioBalanca2.Checked = pesagem("balanca") = "Balança 2"
+                .RadioBalanca1.Checked = pesagem("balanca").ToString = "Balança 1"
+                .RadioBalanca2.Checked = pesagem("balanca").ToString = "Balança 2"
                 .TextPesoBruto.Text = pesagem("peso_bruto")
                 .TextTara.Text = pesagem("tara")
                 .TextPesoLiquido.Text = String.Format("{0: ##0,000}", pesagem("peso_liquido"))

@@ -48,14 +48,14 @@ CREATE TABLE IF NOT EXISTS cd_inf_peso (
   peso_nota DOUBLE NOT NULL DEFAULT 0,
   destino VARCHAR(30) NOT NULL,
   cond_veiculo VARCHAR(20) NOT NULL,
-  balanca VARCHAR(20) NOT NULL DEFAULT '',
+  balanca VARCHAR(20) NULL,
   peso_bruto DOUBLE NOT NULL DEFAULT 0,
   tara DOUBLE NOT NULL DEFAULT 0,
   peso_liquido DOUBLE NOT NULL DEFAULT 0,
   peso_liquido_corrigido DOUBLE NOT NULL DEFAULT 0,
   diferenca DOUBLE NOT NULL DEFAULT 0,
   obs TEXT NULL,
-  usuario VARCHAR(50) NOT NULL DEFAULT '',
+  usuario VARCHAR(50) NULL,
   situacao VARCHAR(20) NOT NULL DEFAULT 'Aberto',
   status VARCHAR(20) NOT NULL DEFAULT 'Aguardando'
 );

@@ -161,6 +161,14 @@ Namespace My
                 Return String.Format("server={0}; user id={1}; password={2}; database={3}", Mysql_host, Mysql_user, Mysql_pass, Mysql_db)
             End Get
         End Property
+
+        ' Mono saves a setting that still holds its default value as empty; set each value again so
+        ' that it is saved as it is.
+        Private Sub MySettings_SettingsSaving(sender As Object, e As Global.System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+            For Each valor As Global.System.Configuration.SettingsPropertyValue In Me.PropertyValues
+                valor.PropertyValue = valor.PropertyValue
+            Next
+        End Sub
     End Class
 End Namespace
 
