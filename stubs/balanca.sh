@@ -15,7 +15,7 @@ case "$1" in
     "$0" parar
     [ -f "$DIR/ptyserial.so" ] || gcc -shared -fPIC -o "$DIR/ptyserial.so" "$(dirname "$0")/ptyserial.c" -ldl
     echo "${2:-0}" > "$DIR/peso"
-    socat pty,raw,echo=0,link="$DIR/porta" pty,raw,echo=0,link="$DIR/escala" & echo $! > "$DIR/socat.pid"
+    socat pty,raw,echo=0,link="$DIR/porta" pty,raw,echo=0,link="$DIR/escala" </dev/null >/dev/null 2>&1 & echo $! > "$DIR/socat.pid"
     while [ ! -e "$DIR/escala" ]; do sleep 0.1; done
     ( while kill -0 "$(cat "$DIR/socat.pid")" 2>/dev/null; do
         printf '%011d kg  \r\n' "$(cat "$DIR/peso")" > "$DIR/escala"; sleep 0.5

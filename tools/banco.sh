@@ -10,7 +10,7 @@ if ! mariadb-admin --socket="$SOCK" ping >/dev/null 2>&1; then
   mkdir -p "$DIR"
   [ -d "$DIR/mysql" ] || mariadb-install-db --datadir="$DIR" --user=root --auth-root-authentication-method=normal >"$DIR/install.log"
   mariadbd --no-defaults --datadir="$DIR" --socket="$SOCK" --port=3306 --bind-address=127.0.0.1 \
-    --user=root --pid-file="$DIR/mysqld.pid" >"$DIR/mysqld.log" 2>&1 &
+    --user=root --pid-file="$DIR/mysqld.pid" </dev/null >"$DIR/mysqld.log" 2>&1 &
   for _ in $(seq 120); do mariadb-admin --socket="$SOCK" ping >/dev/null 2>&1 && break; sleep 0.5; done
 fi
 mariadb --socket="$SOCK" -uroot < "$RAIZ/src/movedb.sql"
