@@ -4,11 +4,8 @@
 ' source of the same name in a grid; a missing report shows an error instead.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
-Imports System.Data
 Imports System.IO
-Imports System.Linq
 Imports System.Reflection
-Imports System.Xml.Linq
 
 Namespace Microsoft.Reporting.WinForms
 
@@ -32,7 +29,7 @@ Namespace Microsoft.Reporting.WinForms
         Public ReadOnly Property ServerReport As New ServerReport
         Private ReadOnly _message As New Label With {.Dock = DockStyle.Top, .AutoSize = True}
         Private ReadOnly _grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True,
-            .AllowUserToAddRows = False, .RowTemplate = New DataGridViewRow With {.Height = 60}}
+            .AllowUserToAddRows = False, .AutoGenerateColumns = False, .RowTemplate = New DataGridViewRow With {.Height = 60}}
 
         Public Sub New()
             Controls.Add(_grid)
@@ -58,16 +55,28 @@ Namespace Microsoft.Reporting.WinForms
                 Dim fields As List(Of String) = dataSet.Descendants(ns + "DataField").Select(Function(f) f.Value).ToList()
                 For Each item As DataRowView In Rows(source.Value)
                     For Each field As String In fields
-                        If Not shown.Columns.Contains(field) Then shown.Columns.Add(field, item.Row.Table.Columns(field).DataType)
+                        Dim kind As Type = item.Row.Table.Columns(field).DataType
+                        If Not shown.Columns.Contains(field) Then shown.Columns.Add(field, If(kind Is GetType(Byte()), GetType(Image), kind))
                     Next
                     Dim line As DataRow = shown.NewRow()
                     For Each field As String In fields
-                        line(field) = item.Row(field)
+                        ' An image field (such as a barcode) is shown as its picture.
+                        Dim bytes As Byte() = TryCast(item.Row(field), Byte())
+                        line(field) = If(bytes Is Nothing, item.Row(field), Image.FromStream(New MemoryStream(bytes)))
                     Next
                     shown.Rows.Add(line)
                 Next
             Next
             _message.Text = report.Descendants(ns + "Value").Select(Function(v) v.Value).FirstOrDefault(Function(v) Not v.StartsWith("="))
+            _grid.Columns.Clear()
+            For Each column As DataColumn In shown.Columns
+                Dim view As DataGridViewColumn = If(column.DataType Is GetType(Image),
+                    New DataGridViewImageColumn With {.ImageLayout = DataGridViewImageCellLayout.Zoom, .Width = 200},
+                    New DataGridViewTextBoxColumn())
+                view.DataPropertyName = column.ColumnName
+                view.HeaderText = column.ColumnName
+                _grid.Columns.Add(view)
+            Next
             _grid.DataSource = shown
         End Sub
 

@@ -2,7 +2,6 @@
 ' OnDataReceived exists, but nothing calls it). Once started by the program's start code, it raises
 ' that event for every open port of the open forms that has bytes waiting; off Mono it does nothing.
 Imports System.IO.Ports
-Imports System.Linq
 Imports System.Reflection
 
 Public Module SerialPortEvents
