@@ -5,7 +5,7 @@ Public Class MDIParent1
     Private Sub Abrir(tela As Form)
         tela.MdiParent = Me
         tela.Show()
-        tela.Focus()
+        tela.Activate()
     End Sub
 
     Private Sub ToolStripMenuItem18_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem18.Click
