@@ -51,6 +51,8 @@ Public Class TicketTests
                    Dim relatorio As RelatorioTicket = Programa.Forms.RelatorioTicket
                    Assert.Equal({codigo(1)}, Codigos(relatorio.movedbDataSet.cd_inf_peso.Rows.Cast(Of DataRow).Select(Function(r) r("Codigo"))))
                    Assert.Empty(Mensagens)
+                   Dim grade As DataGridView = relatorio.Controls(0).Controls.OfType(Of DataGridView).First()
+                   Assert.Equal(1, grade.Rows.Count)
                    relatorio.Close()
                    tela.Close()
                End Sub)
