@@ -29,7 +29,7 @@ Public Class ListaUsuario
         ' cd_loguin's column order.
         IntCodigoUsuario = DgvUsuarios.CurrentRow.Cells(0).Value
 
-        Dispose()
+        Close()
 
     End Sub
 

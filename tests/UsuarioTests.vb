@@ -1,39 +1,59 @@
 Public Class UsuarioTests
+    ''' <summary>
+    ''' Presses "Lista de Usuários" as the user does: while the modal list is up, picks the user's
+    ''' row and presses "Visualizar Usuários"; then the windows must take input again.
+    ''' </summary>
+    Private Sub EscolheNaLista(principal As MDIParent1, cadastro As CadUsuario, usuario As String)
+        Dim escolha As New Windows.Forms.Timer With {.Interval = 100}
+        AddHandler escolha.Tick, Sub()
+                                     Dim lista = Application.OpenForms.OfType(Of ListaUsuario).FirstOrDefault(Function(f) f.Visible)
+                                     If lista Is Nothing Then Exit Sub
+                                     escolha.Stop()
+                                     Dim linha = lista.DgvUsuarios.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) r.Cells(1).Value = usuario)
+                                     If linha Is Nothing Then lista.Close() : Exit Sub
+                                     lista.DgvUsuarios.CurrentCell = linha.Cells(1)
+                                     lista.BtnVilUsuarios.PerformClick()
+                                 End Sub
+        escolha.Start()
+        cadastro.BtnListaUsuario.PerformClick()
+        escolha.Dispose()
+        Assert.True(principal.Enabled AndAlso cadastro.Enabled)
+        Assert.Equal(usuario, cadastro.TextLoguin.Text)
+    End Sub
+
     <Fact>
-    Public Sub SalvaEditaListaEExcluiUsuarioMasNaoOAdmin()
+    Public Sub SalvaEscolheNaListaEditaEExcluiUsuarioMasNaoOAdmin()
         BancoLimpo()
         NaTela(Sub()
+                   Dim principal As MDIParent1 = Programa.Forms.MDIParent1
+                   principal.Show()
+                   principal.ToolStripMenuItem18.PerformClick()
                    Dim cadastro As CadUsuario = Programa.Forms.CadUsuario
-                   cadastro.Show()
-                   cadastro.BtnNovo.PerformClick()
                    cadastro.TextLoguin.Text = "usr1"
                    cadastro.TextSenha.Text = "1"
                    cadastro.CbxTipoUsuario.Text = "Operador"
                    cadastro.BtnSalvaEditar.PerformClick()
                    Assert.Equal({"Novo usuário inserido com sucesso"}, Mensagens)
-                   Dim codigo As Integer = Consulta("SELECT Codigo FROM cd_loguin WHERE Usuario='usr1' AND Perfil='Operador'").Rows(0)(0)
 
-                   Dim lista As ListaUsuario = Programa.Forms.ListaUsuario
-                   lista.Show()
-                   lista.DgvUsuarios.CurrentCell = lista.DgvUsuarios.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(0).Value = codigo).Cells(1)
-                   lista.BtnVilUsuarios.PerformClick()
-                   Assert.Equal(codigo, IntCodigoUsuario)
-
-                   cadastro.TextCodigo.Text = IntCodigoUsuario
-                   Assert.Equal("usr1", cadastro.TextLoguin.Text)
+                   EscolheNaLista(principal, cadastro, "usr1")
                    cadastro.TextSenha.Text = "2"
                    cadastro.BtnSalvaEditar.PerformClick()
-                   Assert.Equal(1, Consulta("SELECT * FROM cd_loguin WHERE Usuario='usr1' AND Senha='2'").Rows.Count)
+                   Assert.Equal(1, Consulta("SELECT * FROM cd_loguin WHERE Usuario='usr1' AND Senha='2' AND Perfil='Operador'").Rows.Count)
 
-                   cadastro.TextCodigo.Text = codigo
+                   cadastro.TextLoguin.Text = "usr2"
+                   cadastro.TextSenha.Text = "3"
+                   cadastro.BtnSalvaEditar.PerformClick()
+                   EscolheNaLista(principal, cadastro, "usr2")
                    cadastro.BtnExcluir.PerformClick()
-                   Assert.Equal(0, Consulta("SELECT * FROM cd_loguin WHERE Usuario='usr1'").Rows.Count)
+                   Assert.Equal(0, Consulta("SELECT * FROM cd_loguin WHERE Usuario='usr2'").Rows.Count)
 
-                   cadastro.TextCodigo.Text = Consulta("SELECT Codigo FROM cd_loguin WHERE Usuario='Admin'").Rows(0)(0)
+                   EscolheNaLista(principal, cadastro, "Admin")
                    cadastro.BtnExcluir.PerformClick()
                    Assert.Contains("O Usuário Adidministrador não pode ser excluido", Mensagens)
                    Assert.Equal(1, Consulta("SELECT * FROM cd_loguin WHERE Usuario='Admin'").Rows.Count)
                    cadastro.Close()
+                   principal.Hide()
+                   Programa.Forms.MDIParent1 = Nothing
                End Sub)
     End Sub
 End Class
