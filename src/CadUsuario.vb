@@ -1,5 +1,7 @@
 Imports MySql.Data.MySqlClient
 Public Class CadUsuario
+    ' The password of the user loaded last, as cd_loguin keeps it (see FHashSenha).
+    Private SenhaGuardada As String
     Private Sub CadUsuario_Load(sender As Object, e As EventArgs) Handles Me.Load
         PLimpaCampos()
     End Sub
@@ -26,7 +28,7 @@ Public Class CadUsuario
         Return True
 
     End Function
-    Private Sub PExcluir()
+    Private Function PExcluir() As Boolean
         Using Con As New MySql.Data.MySqlClient.MySqlConnection(db_con.ConnectionString)
             Try
                 Con.Open()
@@ -34,14 +36,15 @@ Public Class CadUsuario
                 Dim comand As New MySqlCommand(query, Con)
                 comand.Parameters.Add(New MySqlParameter("@Codigo", TextCodigo.Text))
                 comand.ExecuteNonQuery()
+                Return True
             Catch ex As Exception
                 MsgBox("Ocorreu um erro ao temtar Excluir o usuário.:" & ex.Message, MsgBoxStyle.Information)
             Finally
                 Con.Close()
             End Try
         End Using
-    End Sub
-    Private Sub PSalva()
+    End Function
+    Private Function PSalva() As Boolean
         Using Con As New MySql.Data.MySqlClient.MySqlConnection(db_con.ConnectionString)
             Try
                 Con.Open()
@@ -49,18 +52,19 @@ Public Class CadUsuario
                 Dim comand As MySqlCommand
                 comand = New MySqlCommand(query, Con)
                 comand.Parameters.Add(New MySqlParameter("@Usuario", TextLoguin.Text))
-                comand.Parameters.Add(New MySqlParameter("@Senha", TextSenha.Text))
+                comand.Parameters.Add(New MySqlParameter("@Senha", FHashSenha(TextSenha.Text)))
                 comand.Parameters.Add(New MySqlParameter("@Perfil", CbxTipoUsuario.Text))
                 comand.ExecuteNonQuery()
+                Return True
             Catch ex As Exception
                 MsgBox("Ocorreu um erro ao temtar gravar o usuário.:" & ex.Message, MsgBoxStyle.Information)
             Finally
                 Con.Close()
             End Try
         End Using
-    End Sub
+    End Function
 
-    Private Sub PEdita()
+    Private Function PEdita() As Boolean
 
         Using Con As New MySql.Data.MySqlClient.MySqlConnection(db_con.ConnectionString)
             Try
@@ -69,17 +73,17 @@ Public Class CadUsuario
                 Dim comand As MySqlCommand
                 comand = New MySqlCommand(query, Con)
                 comand.Parameters.Add(New MySqlParameter("@Usuario", TextLoguin.Text))
-                comand.Parameters.Add(New MySqlParameter("@Senha", TextSenha.Text))
+                comand.Parameters.Add(New MySqlParameter("@Senha", If(TextSenha.Text = SenhaGuardada, SenhaGuardada, FHashSenha(TextSenha.Text))))
                 comand.Parameters.Add(New MySqlParameter("@Perfil", CbxTipoUsuario.Text))
                 comand.ExecuteNonQuery()
-
+                Return True
             Catch ex As Exception
                 MsgBox("Ocorreu um erro ao temtar auterar o usuário.:" & ex.Message, MsgBoxStyle.Information)
             Finally
                 Con.Close()
             End Try
         End Using
-    End Sub
+    End Function
 
     Private Sub BtnCancelar_Click(sender As Object, e As EventArgs) Handles BtnCancelar.Click
         PLimpaCampos()
@@ -91,11 +95,11 @@ Public Class CadUsuario
         End If
 
         If TextCodigo.Text = "Novo" Then
-                PSalva()
+                If Not PSalva() Then Exit Sub
                 PLimpaCampos()
                 MsgBox("Novo usuário inserido com sucesso", MsgBoxStyle.Information)
             Else
-                PEdita()
+                If Not PEdita() Then Exit Sub
                 PLimpaCampos()
             MsgBox("Usuário Auterado com sucesso", MsgBoxStyle.Information)
         End If
@@ -112,7 +116,7 @@ Public Class CadUsuario
             MsgBox("O Usuário Adidministrador não pode ser excluido", MsgBoxStyle.Information)
             Exit Sub
         End If
-        PExcluir()
+        If Not PExcluir() Then Exit Sub
         PLimpaCampos()
         MsgBox("Usuario excluido com sucesso", MsgBoxStyle.Information)
     End Sub
@@ -128,7 +132,8 @@ Public Class CadUsuario
                 If lerprodut.HasRows Then
                     lerprodut.Read()
                     TextLoguin.Text = lerprodut("Usuario")
-                    TextSenha.Text = lerprodut("Senha")
+                    SenhaGuardada = lerprodut("Senha")
+                    TextSenha.Text = SenhaGuardada
                     CbxTipoUsuario.Text = lerprodut("Perfil")
                 End If
             Catch ex As Exception

@@ -5,7 +5,7 @@ Public Class Login
     Splash.Close()
   End Sub
   Sub Loguin()
-    If Me.TextLoguin.Text = "desenvolvedor" And Me.TextSenha.Text = "<SENHA_DESENVOLVEDOR>" Then
+    If Me.TextLoguin.Text = "desenvolvedor" And My.Settings.SenhaDesenvolvedor <> "" And Me.TextSenha.Text = My.Settings.SenhaDesenvolvedor Then
       strPerfil = "Administrador"
       MDIParent1.Show()
 
@@ -29,17 +29,20 @@ Public Class Login
   End Function
 
   ''' <summary>
-  ''' Looks the login and password up in cd_loguin. On a match the user's data and the menu of the
-  ''' role go to the main window, which takes Login's place; otherwise Login stays.
+  ''' Looks the login up in cd_loguin and checks the password (FSenhaConfere). On a match the user's
+  ''' data and the menu of the role go to the main window, which takes Login's place; otherwise
+  ''' Login stays.
   ''' </summary>
   Sub PLogarSitema()
     Dim usuario As New DataTable
     Try
-      Dim comand As New MySqlCommand("SELECT * FROM cd_loguin WHERE Usuario=@Usuario AND Senha=@Senha", db_con)
+      Dim comand As New MySqlCommand("SELECT * FROM cd_loguin WHERE Usuario=@Usuario", db_con)
       comand.Parameters.AddWithValue("@Usuario", Me.TextLoguin.Text)
-      comand.Parameters.AddWithValue("@Senha", Me.TextSenha.Text)
       Dim adaptador As New MySqlDataAdapter(comand)
       adaptador.Fill(usuario)
+      For Each linha As DataRow In usuario.Select()
+        If Not FSenhaConfere(Me.TextSenha.Text, linha("Senha")) Then usuario.Rows.Remove(linha)
+      Next
     Catch ex As Exception
       MsgBox("Não foi possivel conectar-se ao banco de dados, por favor entre em contato com o suporte!")
       Exit Sub

@@ -416,7 +416,7 @@ Module Mdl_comandos_simples
         Cad_Motorista.TxtCNH.Text = "" Or Cad_Motorista.TxtCNH.Text = " " Or _
         Cad_Motorista.TxtCPF.Text = "" Or Cad_Motorista.TxtCPF.Text = " " Or _
         Cad_Motorista.TxtTelefone.Text = "" Or Cad_Motorista.TxtTelefone.Text = " " Or Cad_Motorista.cmResticao.Text = "" Then
-            MsgBox("Por favor preencha todos os campos com informações validas do motorista que você quer cadastrar!", vbOK)
+            MsgBox("Por favor preencha todos os campos com informações validas do motorista que você quer cadastrar!", vbOKOnly)
         Else
             Call verifica_doc()
             ' doc_valid must be set by verifica_doc just before this. 0 means no CPF or CNH clash,
@@ -425,7 +425,7 @@ Module Mdl_comandos_simples
                 Call S_Motorista()
                 Call limpar_mot()
             Else
-                MsgBox("Esse CPF ou CNH está sendo utilizado!", vbOK)
+                MsgBox("Esse CPF ou CNH está sendo utilizado!", vbOKOnly)
                 ' Only the clashing documents are cleared, and the other fields are kept for a
                 ' retry.
                 Cad_Motorista.TxtCPF.Text = ""
@@ -596,4 +596,27 @@ Module Mdl_comandos_simples
             .TxtValAntt.Text = ""
         End With
     End Sub
+
+    ''' <summary>
+    ''' The password as cd_loguin keeps it: "salt:hash" in base64 (49 characters), the hash made by
+    ''' PBKDF2 with SHA-256 from the password and a new random salt, or from the salt given.
+    ''' </summary>
+    Public Function FHashSenha(senha As String, Optional sal As Byte() = Nothing) As String
+        If sal Is Nothing Then
+            sal = New Byte(15) {}
+            Security.Cryptography.RandomNumberGenerator.Create().GetBytes(sal)
+        End If
+        Using derivacao As New Security.Cryptography.Rfc2898DeriveBytes(senha, sal, 10000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(sal) & ":" & Convert.ToBase64String(derivacao.GetBytes(18))
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' True when the password typed is the one kept. A password kept before FHashSenha, in plain
+    ''' text, is compared as it is.
+    ''' </summary>
+    Public Function FSenhaConfere(senha As String, guardada As String) As Boolean
+        If guardada.Length <> 49 OrElse guardada(24) <> ":"c Then Return senha = guardada
+        Return FHashSenha(senha, Convert.FromBase64String(guardada.Substring(0, 24))) = guardada
+    End Function
 End Module

@@ -30,13 +30,14 @@ Public Class Pesagem
 
     ''' <summary>
     ''' Runs on a serial-port worker thread, not the UI thread. ReadExisting returns whatever bytes
-    ''' are buffered, which may be part of a reading or several. Any error is swallowed, so that
-    ''' chunk is lost.
+    ''' are buffered, which may be part of a reading or several. An error, in the read or in the
+    ''' reopening of the port, is shown to the operator.
     ''' </summary>
     Private Sub SerialPort1_DataReceived(sender As Object, e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         Try
             ReceivedText(SerialPort1.ReadExisting())
         Catch ex As Exception
+            MsgBox("Ocorreu um erro na comunicação com a balança: " & ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -85,18 +86,19 @@ Public Class Pesagem
         If Val1 = "Pesagem" Then Exit Sub
         Try
             ' Nothing is parsed until 18 characters have built up. The weight is the first 11 of
-            ' them, and anything after the 18th is discarded when the buffers are cleared.
+            ' them, and anything after the 18th is kept as the start of the next reading.
             If Me.TextBox4.TextLength >= 18 Then
                 Val2 = Me.TextBox4.Text.Substring(0, 18)
                 TextBox6.Text = Val2
                 Val2 = Me.TextBox6.Text.Substring(0, 11)
-                ' Multiplying by 1 turns the text into a number, so leading zeros drop:
-                ' "0001234.500" shows as 1234.5. Text that is not a number throws, and the Catch
-                ' below clears every buffer.
-                Me.TextPeso.Text = String.Format("{0:##0.000}", Val2) * 1
-                TextBox4.Text = ""
-                TextBox3.Text = ""
+                ' The scale writes a dot as the decimal point, whatever the culture; the number
+                ' drops leading zeros: "0001234.500" shows as 1234.5 (1234,5 in pt-BR). Text that
+                ' is not a number throws, and the Catch below clears every buffer.
+                Me.TextPeso.Text = String.Format("{0:##0.000}", Double.Parse(Val2, Globalization.CultureInfo.InvariantCulture)) * 1
+                TextBox3.Text = TextBox4.Text.Substring(18)
+                TextBox4.Text = TextBox3.Text
                 RichTextBox2.Text = ""
+                If VSemaforo = "Automatico" Then SemaforoStatus()
             End If
         Catch ex As Exception
             TextBox3.Text = ""
@@ -157,6 +159,7 @@ Public Class Pesagem
     End Sub
 
     Private Sub ChekdSemafaro()
+        VSemaforo = My.Settings.Semaforo
         If My.Settings.Semaforo = "Automatico" Then
             RadioButton3.Checked = True
         Else
@@ -192,11 +195,11 @@ Public Class Pesagem
     End Sub
 
     ''' <summary>
-    ''' An empty weight gives green, and over 300 gives red. A number from 0 to 300 leaves the light
-    ''' as it was. This runs only on activation and mode change, not after each reading.
+    ''' An empty weight or one up to 300 gives green, and over 300 gives red. This runs on activation,
+    ''' on mode change and, in automatic mode, after each reading.
     ''' </summary>
     Private Sub SemaforoStatus()
-        If TextPeso.Text = "" Then
+        If TextPeso.Text = "" OrElse (IsNumeric(TextPeso.Text) AndAlso CDbl(TextPeso.Text) <= 300) Then
             SemaforoLiberado()
         End If
         If IsNumeric(TextPeso.Text) AndAlso CDbl(TextPeso.Text) > 300 Then
@@ -222,8 +225,7 @@ Public Class Pesagem
     End Sub
 
     ''' <summary>
-    ''' VSemaforo is set only by the mode radio clicks, so until the operator clicks one, neither
-    ''' branch sees a mode.
+    ''' VSemaforo holds the saved mode from activation on, and the mode the operator clicks.
     ''' </summary>
     Private Sub OvalLiberado_Click(sender As Object, e As EventArgs) Handles OvalLiberado.Click
         If VSemaforo = "Manual" Then
@@ -235,7 +237,7 @@ Public Class Pesagem
     End Sub
 
     Private Sub OvalParado_Click(sender As Object, e As EventArgs) Handles OvalParado.Click
-        If VSemaforo = "Automatico" Then
+        If VSemaforo = "Manual" Then
             SemaforParado()
         Else
             MsgBox("Semaforo em automatico")

@@ -2,6 +2,7 @@
 CREATE DATABASE IF NOT EXISTS movedb CHARACTER SET utf8mb4;
 USE movedb;
 
+-- Senha: "salt:hash" as FHashSenha makes it (49 characters), or a password kept in plain text.
 CREATE TABLE IF NOT EXISTS cd_loguin (
   Codigo INT AUTO_INCREMENT PRIMARY KEY,
   Usuario VARCHAR(50) NOT NULL,

@@ -2,10 +2,17 @@ Public Class LoginTests
     <Fact>
     Public Sub SenhaErradaFicaNoLoginECertaAbreOMenuDoCargo()
         BancoLimpo()
-        Consulta("INSERT INTO cd_loguin (Usuario, Senha, Perfil, Nome, Sobrenome) VALUES ('fab1', '123', 'Fabrica', 'Ana', 'Lima')")
+        Consulta("INSERT INTO cd_loguin (Usuario, Senha, Perfil, Nome, Sobrenome) VALUES ('fab1', '" & FHashSenha("123") & "', 'Fabrica', 'Ana', 'Lima')")
         NaTela(Sub()
                    Dim login As Login = Programa.Forms.Login
                    login.Show()
+                   ' The developer's login built into the program opens nothing unless the .config sets it.
+                   login.TextLoguin.Text = "desenvolvedor"
+                   login.TextSenha.Text = "<SENHA_DESENVOLVEDOR>"
+                   login.BtnOk.PerformClick()
+                   Assert.False(Programa.Forms.MDIParent1.Visible)
+                   Assert.True(login.Visible)
+
                    login.TextLoguin.Text = "fab1"
                    login.TextSenha.Text = "errada"
                    login.BtnOk.PerformClick()

@@ -35,10 +35,28 @@ Public Class UsuarioTests
                    cadastro.BtnSalvaEditar.PerformClick()
                    Assert.Equal({"Novo usuário inserido com sucesso"}, Mensagens)
 
+                   ' A save that the database refuses (a login longer than the column) is no success.
+                   Mensagens.Clear()
+                   cadastro.TextLoguin.Text = New String("x"c, 51)
+                   cadastro.TextSenha.Text = "1"
+                   cadastro.BtnSalvaEditar.PerformClick()
+                   Assert.Single(Mensagens)
+                   Assert.StartsWith("Ocorreu um erro ao temtar gravar o usuário", Mensagens(0))
+                   Assert.Equal(New String("x"c, 51), cadastro.TextLoguin.Text)
+
                    EscolheNaLista(principal, cadastro, "usr1")
+                   Mensagens.Clear()
+                   cadastro.TextLoguin.Text = New String("x"c, 51)
+                   cadastro.BtnSalvaEditar.PerformClick()
+                   Assert.Single(Mensagens)
+                   Assert.StartsWith("Ocorreu um erro ao temtar auterar o usuário", Mensagens(0))
+                   cadastro.TextLoguin.Text = "usr1"
                    cadastro.TextSenha.Text = "2"
                    cadastro.BtnSalvaEditar.PerformClick()
-                   Assert.Equal(1, Consulta("SELECT * FROM cd_loguin WHERE Usuario='usr1' AND Senha='2' AND Perfil='Operador'").Rows.Count)
+                   ' The password is kept hashed, never as typed.
+                   Dim senha As String = Consulta("SELECT Senha FROM cd_loguin WHERE Usuario='usr1' AND Perfil='Operador'").Rows(0)(0)
+                   Assert.NotEqual("2", senha)
+                   Assert.True(FSenhaConfere("2", senha))
 
                    cadastro.TextLoguin.Text = "usr2"
                    cadastro.TextSenha.Text = "3"

@@ -155,6 +155,16 @@ Namespace My
             End Set
         End Property
 
+        ' The developer's login (Login.Loguin) works only where the program's .config sets this.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property SenhaDesenvolvedor() As String
+            Get
+                Return CType(Me("SenhaDesenvolvedor"),String)
+            End Get
+        End Property
+
         ' The table adapters' connection string, made from the connection settings above.
         Public ReadOnly Property movedbDataSet() As String
             Get
