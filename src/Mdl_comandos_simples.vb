@@ -8,12 +8,12 @@ Module Mdl_comandos_simples
         If PesagemEntradaSaida.TextPesoReal.Text > PesagemEntradaSaida.TextPesoBruto.Text Then
             ' Net weight is the absolute gap between gross and the second reading. For example,
             ' 30,000 and 12,000 give 18,000 whichever is larger.
-            PesoLiquido = CDbl(CStr(PesagemEntradaSaida.TextPesoBruto.Text)) - CDbl(CStr(PesagemEntradaSaida.TextPesoReal.Text))
+            PesoLiquido = CDbl(PesagemEntradaSaida.TextPesoBruto.Text) - CDbl(PesagemEntradaSaida.TextPesoReal.Text)
             PesoLiquido = Math.Abs(PesoLiquido)
             PesagemEntradaSaida.TextPesoLiquido.Text = String.Format("{0: ##0,000}", Math.Abs(PesoLiquido))
             ' The net is read back from the formatted text box, not from PesoLiquido, so the
             ' percentage is computed from the value as displayed.
-            Liquido = CDbl(CStr(PesagemEntradaSaida.TextPesoLiquido.Text)) - CDbl(CStr(PesagemEntradaSaida.TextPesoNotafiscal.Text))
+            Liquido = CDbl(PesagemEntradaSaida.TextPesoLiquido.Text) - CDbl(PesagemEntradaSaida.TextPesoNotafiscal.Text)
             ' Percentage gap from the invoice weight is |net − invoice| / invoice × 100. For
             ' example, a net of 18,000 against an invoice of 18,500 gives −500 / 18,500 × 100 ≈
             ' 2.70. An invoice weight of 0 gives Infinity in Double arithmetic, or NaN when the
@@ -27,9 +27,9 @@ Module Mdl_comandos_simples
             Call PListaPesagenAberta()
             Call PcCarregaPesagem()
         Else
-            PesoLiquido = CDbl(CStr(PesagemEntradaSaida.TextPesoBruto.Text)) - CDbl(CStr(PesagemEntradaSaida.TextPesoReal.Text))
+            PesoLiquido = CDbl(PesagemEntradaSaida.TextPesoBruto.Text) - CDbl(PesagemEntradaSaida.TextPesoReal.Text)
             PesagemEntradaSaida.TextPesoLiquido.Text = String.Format("{0: ##0,000}", Math.Abs(PesoLiquido))
-            Liquido = CDbl(CStr(PesagemEntradaSaida.TextPesoLiquido.Text)) - CDbl(CStr(PesagemEntradaSaida.TextPesoNotafiscal.Text))
+            Liquido = CDbl(PesagemEntradaSaida.TextPesoLiquido.Text) - CDbl(PesagemEntradaSaida.TextPesoNotafiscal.Text)
             Diferensareal = CDbl(Liquido) / CDbl(PesagemEntradaSaida.TextPesoNotafiscal.Text) * 100
             Diferensareal = Math.Abs(Diferensareal)
             PesagemEntradaSaida.TextDiferença.Text = String.Format("{0: #0.00}", Math.Abs(Diferensareal))

@@ -136,9 +136,7 @@ Public Class Pesagem
 
     Private Sub RadioButton1_Click(sender As Object, e As EventArgs) Handles RadioButton1.Click
         If RadioButton1.Checked = True Then
-            Dim balX As String
-            balX = "Bal1"
-            My.Settings.Balnça = balX
+            My.Settings.Balnça = "Bal1"
             My.Settings.Save() 'Gravando o Arquivo
             My.Settings.Reload() 'Carrenda o arquivo
             MsgBox("Leitura de peso da balança 1")
@@ -148,9 +146,7 @@ Public Class Pesagem
 
     Private Sub RadioButton2_Click(sender As Object, e As EventArgs) Handles RadioButton2.Click
         If RadioButton2.Checked = True Then
-            Dim bal2Y As String
-            bal2Y = "Bal2"
-            My.Settings.Balnça = bal2Y
+            My.Settings.Balnça = "Bal2"
             My.Settings.Save() 'Gravando o Arquivo
             My.Settings.Reload() 'Carrenda o arquivo
             MsgBox("Leitura de peso da balança 2")
