@@ -19,9 +19,9 @@ Public Class CofiguracaoBalanca
 
   Private Sub AtualizaBala()
     ComBalanca = My.Settings.PortaComBalança
-    PrimariaEscala = My.Settings.EscalaPrimaria
-    EscalaSecundaria = My.Settings.FundoEscala
-    Balde = My.Settings.BaudRate
+    EscalaPrimaria = My.Settings.EscalaPrimaria
+    FundoEscala = My.Settings.FundoEscala
+    BaudRate = My.Settings.BaudRate
     ModBalan1 = My.Settings.ModBalanca1
 
   End Sub
@@ -34,9 +34,9 @@ Public Class CofiguracaoBalanca
 
     ' Text is set directly, so a saved port absent from this list still shows.
     CbxCom.Text = ComBalanca
-    TextEscala.Text = PrimariaEscala
-    TextFundoEscala.Text = EscalaSecundaria
-    CbxVelo.Text = Balde
+    TextEscala.Text = EscalaPrimaria
+    TextFundoEscala.Text = FundoEscala
+    CbxVelo.Text = BaudRate
     TextModBalanca.Text = ModBalan1
 
   End Sub

@@ -23,9 +23,9 @@ Module Mdl_variaveis
     Public doc_valid As Integer
 
     Public ComBalanca As String = My.Settings.PortaComBalança
-    Public PrimariaEscala As String = My.Settings.EscalaPrimaria
-    Public EscalaSecundaria As String = My.Settings.FundoEscala
-    Public Balde As String = My.Settings.BaudRate
+    Public EscalaPrimaria As String = My.Settings.EscalaPrimaria
+    Public FundoEscala As String = My.Settings.FundoEscala
+    Public BaudRate As String = My.Settings.BaudRate
     Public ModBalan1 As String = My.Settings.ModBalanca1
 
     Public PesoLiquido As Double

@@ -21,7 +21,7 @@ Public Class Pesagem
         'Abre a comunicação com a porta
         Try
             SerialPort1.PortName = ComBalanca
-            SerialPort1.BaudRate = Balde
+            SerialPort1.BaudRate = BaudRate
             SerialPort1.Open()
         Catch ex As Exception
             MsgBox("Configure corretamente a porta de comunicação", vbInformation)
