@@ -13,8 +13,8 @@ Public Class Pesagem
     Private VData1 As String
     Private Leitor As String
 
-    Private Val1, Val2, Val3 As String
-    Private Val4, Val5 As Integer
+    Private UltimoTrecho, Leitura, Val3 As String
+    Private TentativasPorta, Val5 As Integer
     Delegate Sub SetTextCallback(ByVal [text] As String)
 
     Private Sub Pesagem_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -42,20 +42,20 @@ Public Class Pesagem
     End Sub
 
     ''' <summary>
-    ''' Retries by reopening the port, adding one to Val4 each time. On the call after the fifth
-    ''' retry it shows the message and resets the counter instead. A successful read never resets
-    ''' Val4.
+    ''' Retries by reopening the port, adding one to TentativasPorta each time. On the call after
+    ''' the fifth retry it shows the message and resets the counter instead. A successful read never
+    ''' resets TentativasPorta.
     ''' </summary>
     Private Sub ResetPort1()
-        If Val4 = 5 Then
+        If TentativasPorta = 5 Then
             MsgBox("Ocorreu um erro na comunicação com a balança" & _
                    "feche a tela de pesagem e abra denovo" & _
                    "Caso o problema percista contacta o adminstrador do sistema.", vbCritical)
-            Val4 = 0
+            TentativasPorta = 0
         Else
             SerialPort1.Close()
             SerialPort1.Open()
-            Val4 = Val4 + 1
+            TentativasPorta = TentativasPorta + 1
         End If
     End Sub
 
@@ -68,10 +68,10 @@ Public Class Pesagem
                 Me.Invoke(x, New Object() {(text)})
             Else
                 Me.RichTextBox2.Text &= [text]
-                Val1 = [text]
+                UltimoTrecho = [text]
                 ' Chunks are appended to TextBox3 and mirrored into TextBox4, where Timer1 looks
                 ' for a complete reading.
-                Me.TextBox3.Text &= Val1
+                Me.TextBox3.Text &= UltimoTrecho
                 Me.TextBox4.Text = ""
                 Me.TextBox4.Text = Me.TextBox3.Text
             End If
@@ -81,20 +81,20 @@ Public Class Pesagem
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ' Val1 holds only the last chunk received, so parsing pauses only while that chunk is
-        ' exactly "Pesagem".
-        If Val1 = "Pesagem" Then Exit Sub
+        ' UltimoTrecho holds only the last chunk received, so parsing pauses only while that chunk
+        ' is exactly "Pesagem".
+        If UltimoTrecho = "Pesagem" Then Exit Sub
         Try
             ' Nothing is parsed until 18 characters have built up. The weight is the first 11 of
             ' them, and anything after the 18th is kept as the start of the next reading.
             If Me.TextBox4.TextLength >= 18 Then
-                Val2 = Me.TextBox4.Text.Substring(0, 18)
-                TextBox6.Text = Val2
-                Val2 = Me.TextBox6.Text.Substring(0, 11)
+                Leitura = Me.TextBox4.Text.Substring(0, 18)
+                TextBox6.Text = Leitura
+                Leitura = Me.TextBox6.Text.Substring(0, 11)
                 ' The scale writes a dot as the decimal point, whatever the culture; the number
                 ' drops leading zeros: "0001234.500" shows as 1234.5 (1234,5 in pt-BR). Text that
                 ' is not a number throws, and the Catch below clears every buffer.
-                Me.TextPeso.Text = String.Format("{0:##0.000}", Double.Parse(Val2, Globalization.CultureInfo.InvariantCulture)) * 1
+                Me.TextPeso.Text = String.Format("{0:##0.000}", Double.Parse(Leitura, Globalization.CultureInfo.InvariantCulture)) * 1
                 TextBox3.Text = TextBox4.Text.Substring(18)
                 TextBox4.Text = TextBox3.Text
                 RichTextBox2.Text = ""
