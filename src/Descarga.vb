@@ -1,7 +1,7 @@
 Imports MySql.Data.MySqlClient
 
 Public Class Descarga
-    Public teste As String
+    Public StatusOrdem As String
 
     Private Sub Descarga_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -19,7 +19,7 @@ Public Class Descarga
             txt_Ticket.Focus()
             txt_Ticket.Select()
 
-            If teste = "Descarregado" Then
+            If StatusOrdem = "Descarregado" Then
                 MsgBox("Por favor faça a leitura de outro ticket, pois o que você está lendo já foi fechado", MsgBoxStyle.Exclamation)
                 limpar_ordem()
 
@@ -90,7 +90,7 @@ Public Class Descarga
     End Function
 
     ''' <summary>
-    ''' Shows the order of the ticket and keeps its unloading status in teste.
+    ''' Shows the order of the ticket and keeps its unloading status in StatusOrdem.
     ''' </summary>
     Private Sub pesquisa_ordem()
         Try
@@ -102,10 +102,10 @@ Public Class Descarga
                 txt_Motorista.Text = ordem("motorista")
                 txt_Placa.Text = ordem("placa")
                 txt_Produto.Text = ordem("produto")
-                teste = ordem("status")
+                StatusOrdem = ordem("status")
             Else
                 limpar_ordem()
-                teste = ""
+                StatusOrdem = ""
             End If
             ordem.Close()
         Catch ex As Exception

@@ -25,7 +25,7 @@ Public Class DescargaTests
                    tela.txt_Motorista.Text = ""
                    Le(tela, codigo.PadLeft(13, "0"c) & "7")
                    Assert.Equal("João", tela.txt_Motorista.Text)
-                   Assert.Equal("Aguardando", tela.teste)
+                   Assert.Equal("Aguardando", tela.StatusOrdem)
 
                    tela.BtnDescarregado.PerformClick()
                    Assert.Equal("Descarregado", Consulta("SELECT status FROM cd_inf_peso WHERE Codigo=" & codigo).Rows(0)(0))
